@@ -1,0 +1,246 @@
+Imports System.IO
+Imports System.Text
+
+Public Class clsSortDiff
+    Private m_strOrgFileName As String
+    Private m_strCmpFileName As String
+    Private m_objOrgDataTable As DataTable
+    Private m_objCmpDataTable As DataTable
+    Private m_objDiffDataTable As DataTable
+
+
+    '' <summary>比較データ書き込み関数</summary>
+    '' <param name="strFileName">比較データ出力ファイル名</param>
+    '' <param name="blnUnMach">True：不一致。False：一致＆不一致</param>
+    Public Function gfnc_blnPutCSV(ByVal strFileName As String, Optional ByVal blnUnMach As Boolean = False) As Boolean
+        Dim blnRetValue As Boolean = False
+        Dim intCount As Integer
+        Dim strInputData As String = ""
+        Dim objDiffDataTable As DataTable
+        Dim sWriter As StreamWriter = Nothing
+
+        Try
+            objDiffDataTable = Me.ffnc_objDiffData(blnUnMach)
+            '書込文字編集
+            For intCount = 0 To objDiffDataTable.Rows.Count - 1
+                strInputData += ControlChars.Quote &
+                                objDiffDataTable.Rows(intCount).Item(0) &
+                                ControlChars.Quote &
+                                "," &
+                                ControlChars.Quote &
+                                objDiffDataTable.Rows(intCount).Item(1) &
+                                ControlChars.Quote &
+                                ControlChars.CrLf
+            Next
+            sWriter = Nothing
+            '書込
+            Try
+                ' Append is False, so an existing file is overwritten.
+                sWriter = New StreamWriter(strFileName, False,
+                                           Encoding.GetEncoding("shift_jis"))
+                sWriter.Write(strInputData)
+                blnRetValue = True
+            Catch exp As Exception
+            Finally
+                sWriter.Close()
+            End Try
+        Catch exp As Exception
+        End Try
+        ' True only when the write finished; any exception is swallowed and gives False.
+        Return blnRetValue
+    End Function
+
+    Public Function ffnc_objDiffData(Optional ByVal blnUnMach As Boolean = False) As DataTable
+        Dim objDiffDataTable As New DataTable
+        Dim intOrgCount As Integer = 0
+        Dim intCmpCount As Integer = 0
+        Dim intCount As Integer
+        Dim intLen As Integer
+        Dim objOrgDataColumn As DataColumn
+        Dim objCmpDataColumn As DataColumn
+        Dim objDataRow As DataRow = Nothing
+        Dim intCmtCount As Integer = 0
+        Dim intTextLen As Integer = 0
+        Dim blnComment As Boolean = False
+        Dim strData As String = ""
+        Dim blnSelect As Boolean = False
+        objOrgDataColumn = New DataColumn("OrgData")
+        objCmpDataColumn = New DataColumn("CmpData")
+        'データテーブル項目設定
+        objDiffDataTable.Columns.Add(objOrgDataColumn)
+        objDiffDataTable.Columns.Add(objCmpDataColumn)
+        'コメント判定
+        If f_strCommentWord IsNot Nothing Then
+            blnComment = True
+            ' This is the upper bound of the marker loop; an empty array gives -1, and then no
+            ' line counts as a comment.
+            intTextLen = f_strCommentWord.Length - 1
+        End If
+        For intOrgCount = 0 To m_objOrgDataTable.Rows.Count - 1
+            blnSelect = False
+            If blnComment Then
+                strData = m_objOrgDataTable.Rows(intOrgCount).Item(0).ToString
+                For intCmtCount = 0 To intTextLen
+                    ' Leading blanks on the line and around each marker are ignored, so an
+                    ' indented comment is still skipped.
+                    If Mid(strData.Trim, 1, f_strCommentWord(intCmtCount).Trim().Length) = f_strCommentWord(intCmtCount).Trim Then
+                        blnSelect = True
+                    End If
+                Next
+            End If
+            If blnSelect Then
+            Else
+                ' Both tables are sorted, so this is a merge: intCmpCount is the first compare
+                ' line not yet used, and each pass of the inner loop settles one step. For
+                ' example, Org {"a","c"} against Cmp {"b","c"} gives ("a",""), ("","b"),
+                ' ("c","c").
+                objDataRow = objDiffDataTable.NewRow()
+                For intCount = intCmpCount To m_objCmpDataTable.Rows.Count - 1
+                    blnSelect = False
+                    If blnComment Then
+                        strData = m_objCmpDataTable.Rows(intCount).Item(0).ToString
+                        For intCmtCount = 0 To intTextLen
+                            If Mid(strData.Trim, 1, f_strCommentWord(intCmtCount).Trim().Length) = f_strCommentWord(intCmtCount).Trim Then
+                                blnSelect = True
+                            End If
+                        Next
+                    End If
+                    ' Compare-side comment lines are skipped on every pass but never move
+                    ' intCmpCount; the next pass scans them again.
+                    If blnSelect Then
+                    Else
+                        Select Case m_objOrgDataTable.Rows(intOrgCount).Item(0).ToString
+                            Case Is < m_objCmpDataTable.Rows(intCount).Item(0).ToString
+                                objDataRow(0) = m_objOrgDataTable.Rows(intOrgCount).Item(0).ToString
+                                objDataRow(1) = ""
+                                objDiffDataTable.Rows.Add(objDataRow)
+                                Exit For
+                            Case Is = m_objCmpDataTable.Rows(intCount).Item(0).ToString
+                                If blnUnMach Then
+                                Else
+                                    objDataRow(0) = m_objOrgDataTable.Rows(intOrgCount).Item(0).ToString
+                                    objDataRow(1) = m_objCmpDataTable.Rows(intCount).Item(0).ToString
+                                    objDiffDataTable.Rows.Add(objDataRow)
+                                End If
+                                ' A match uses up the compare line even when blnUnMach hides the
+                                ' pair, so it is never reported as a compare-only line.
+                                intCmpCount = intCmpCount + 1
+                                Exit For
+                            Case Is > m_objCmpDataTable.Rows(intCount).Item(0).ToString
+                                objDataRow(0) = ""
+                                objDataRow(1) = m_objCmpDataTable.Rows(intCount).Item(0).ToString
+                                objDiffDataTable.Rows.Add(objDataRow)
+                                ' The compare line sorted first, so it is output alone. The same
+                                ' original line must then be tested again against the next compare
+                                ' line; the outer Next undoes this decrement.
+                                intOrgCount = intOrgCount - 1
+                                intCmpCount = intCmpCount + 1
+                                Exit For
+                        End Select
+                    End If
+                Next
+            End If
+        Next
+        Return objDiffDataTable
+    End Function
+
+    Private Function mfnc_objSortedDataTable(ByVal strFileName As String) As DataTable
+        Dim intCount As Integer
+        Dim objSortedDataTable As New DataTable
+        Dim objDataTable As New DataTable
+        Dim objDataColumn As DataColumn
+        Dim objDataColumn00 As DataColumn
+        Dim objDataView As DataView
+        Dim strFileData() As String
+        Dim objDataRowView As DataRowView
+        objDataColumn = New DataColumn("DataLine")
+        ' A DataColumn can belong to only one DataTable, so each table needs its own column
+        ' object.
+        objDataColumn00 = New DataColumn("DataLine")
+        Dim objDataRow As DataRow = Nothing
+        With objSortedDataTable
+            .Columns.Add(objDataColumn)
+        End With
+        'データ取得
+        With objDataTable
+            .Columns.Add(objDataColumn00)
+            strFileData = mfnc_strFileData(strFileName)
+            For intCount = 0 To strFileData.Length - 1
+                objDataRow = .NewRow
+                objDataRow(0) = strFileData(intCount)
+                .Rows.Add(objDataRow)
+            Next
+        End With
+        'ソート実施
+        objDataView = New DataView(objDataTable)
+        objDataView.Sort = "DataLine"
+        '結果格納
+        For Each objDataRowView In objDataView
+            objDataRow = objSortedDataTable.NewRow
+            objDataRow(0) = objDataRowView.Row.Item(0).ToString
+            objSortedDataTable.Rows.Add(objDataRow)
+        Next
+        Return objSortedDataTable
+    End Function
+
+    Private Function mfnc_strFileData(ByVal strFileName As String) As String()
+        Dim intCount As Integer
+        Dim sReader As StreamReader
+        Dim strFileData() As String = Nothing
+        Dim strData As String = ""
+        intCount = 0
+        sReader = Nothing
+        Try
+            sReader = New StreamReader(strFileName,
+                                       Encoding.GetEncoding("shift_jis"))
+            Do While sReader.Peek > -1
+                strData = sReader.ReadLine
+                ' Lines that are empty or only blanks are dropped, while kept lines stay
+                ' untrimmed, leading spaces included.
+                If strData.Trim.Length > 0 Then
+                    ReDim Preserve strFileData(intCount)
+                    strFileData(intCount) = strData
+                    intCount += 1
+                End If
+            Loop
+        Catch exp As Exception
+        Finally
+            sReader.Close()
+        End Try
+        Return strFileData
+    End Function
+
+    Public WriteOnly Property CommentWord() As String()
+        Set(value As String())
+            f_strCommentWord = value
+        End Set
+    End Property
+
+    Public ReadOnly Property OrgDataTable() As DataTable
+        Get
+            Return m_objOrgDataTable
+        End Get
+    End Property
+
+    Public ReadOnly Property CmpDataTable() As DataTable
+        Get
+            Return m_objCmpDataTable
+        End Get
+    End Property
+
+    Public WriteOnly Property OrgFileName() As String
+        Set(value As String)
+            m_strOrgFileName = value.Trim
+            ' Setting the name reads and sorts the file at once, so this and CmpFileName must be
+            ' set before ffnc_objDiffData.
+            m_objOrgDataTable = mfnc_objSortedDataTable(value.Trim)
+        End Set
+    End Property
+
+    Public WriteOnly Property CmpFileName() As String
+        Set(value As String)
+            m_strCmpFileName = value.Trim
+            m_objCmpDataTable = mfnc_objSortedDataTable(value.Trim)
+        End Set
+    End Property
+End Class
