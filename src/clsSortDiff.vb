@@ -59,35 +59,14 @@ Public Class clsSortDiff
         Dim objOrgDataColumn As DataColumn
         Dim objCmpDataColumn As DataColumn
         Dim objDataRow As DataRow = Nothing
-        Dim intCmtCount As Integer = 0
-        Dim intTextLen As Integer = 0
-        Dim blnComment As Boolean = False
-        Dim strData As String = ""
         Dim blnSelect As Boolean = False
         objOrgDataColumn = New DataColumn("OrgData")
         objCmpDataColumn = New DataColumn("CmpData")
         'データテーブル項目設定
         objDiffDataTable.Columns.Add(objOrgDataColumn)
         objDiffDataTable.Columns.Add(objCmpDataColumn)
-        'コメント判定
-        If f_strCommentWord IsNot Nothing Then
-            blnComment = True
-            ' This is the upper bound of the marker loop; an empty array gives -1, and then no
-            ' line counts as a comment.
-            intTextLen = f_strCommentWord.Length - 1
-        End If
         For intOrgCount = 0 To m_objOrgDataTable.Rows.Count - 1
-            blnSelect = False
-            If blnComment Then
-                strData = m_objOrgDataTable.Rows(intOrgCount).Item(0).ToString
-                For intCmtCount = 0 To intTextLen
-                    ' Leading blanks on the line and around each marker are ignored, so an
-                    ' indented comment is still skipped.
-                    If Mid(strData.Trim, 1, f_strCommentWord(intCmtCount).Trim().Length) = f_strCommentWord(intCmtCount).Trim Then
-                        blnSelect = True
-                    End If
-                Next
-            End If
+            blnSelect = mfnc_blnComment(m_objOrgDataTable.Rows(intOrgCount).Item(0).ToString)
             If blnSelect Then
             Else
                 ' Both tables are sorted, so this is a merge: intCmpCount is the first compare
@@ -96,17 +75,9 @@ Public Class clsSortDiff
                 ' ("c","c").
                 objDataRow = objDiffDataTable.NewRow()
                 For intCount = intCmpCount To m_objCmpDataTable.Rows.Count - 1
-                    blnSelect = False
-                    If blnComment Then
-                        strData = m_objCmpDataTable.Rows(intCount).Item(0).ToString
-                        For intCmtCount = 0 To intTextLen
-                            If Mid(strData.Trim, 1, f_strCommentWord(intCmtCount).Trim().Length) = f_strCommentWord(intCmtCount).Trim Then
-                                blnSelect = True
-                            End If
-                        Next
-                    End If
-                    ' Compare-side comment lines are skipped on every pass but never move
-                    ' intCmpCount; the next pass scans them again.
+                    blnSelect = mfnc_blnComment(m_objCmpDataTable.Rows(intCount).Item(0).ToString)
+                    ' Compare-side comment lines are skipped; a used compare line moves
+                    ' intCmpCount past them.
                     If blnSelect Then
                     Else
                         Select Case m_objOrgDataTable.Rows(intOrgCount).Item(0).ToString
@@ -124,7 +95,7 @@ Public Class clsSortDiff
                                 End If
                                 ' A match uses up the compare line even when blnUnMach hides the
                                 ' pair, so it is never reported as a compare-only line.
-                                intCmpCount = intCmpCount + 1
+                                intCmpCount = intCount + 1
                                 Exit For
                             Case Is > m_objCmpDataTable.Rows(intCount).Item(0).ToString
                                 objDataRow(0) = ""
@@ -134,14 +105,46 @@ Public Class clsSortDiff
                                 ' original line must then be tested again against the next compare
                                 ' line; the outer Next undoes this decrement.
                                 intOrgCount = intOrgCount - 1
-                                intCmpCount = intCmpCount + 1
+                                intCmpCount = intCount + 1
                                 Exit For
                         End Select
                     End If
                 Next
+                ' No compare line is left to test, so the original line is only in the original.
+                If intCount = m_objCmpDataTable.Rows.Count Then
+                    objDataRow(0) = m_objOrgDataTable.Rows(intOrgCount).Item(0).ToString
+                    objDataRow(1) = ""
+                    objDiffDataTable.Rows.Add(objDataRow)
+                End If
+            End If
+        Next
+        ' Compare lines left after the last original line are only in the compare file.
+        For intCount = intCmpCount To m_objCmpDataTable.Rows.Count - 1
+            If Not mfnc_blnComment(m_objCmpDataTable.Rows(intCount).Item(0).ToString) Then
+                objDataRow = objDiffDataTable.NewRow()
+                objDataRow(0) = ""
+                objDataRow(1) = m_objCmpDataTable.Rows(intCount).Item(0).ToString
+                objDiffDataTable.Rows.Add(objDataRow)
             End If
         Next
         Return objDiffDataTable
+    End Function
+
+    Private Function mfnc_blnComment(ByVal strData As String) As Boolean
+        Dim intCmtCount As Integer
+        Dim blnComment As Boolean = False
+        'コメント判定
+        If f_strCommentWord IsNot Nothing Then
+            ' An empty array gives no pass, and then no line counts as a comment.
+            For intCmtCount = 0 To f_strCommentWord.Length - 1
+                ' Leading blanks on the line and around each marker are ignored, so an
+                ' indented comment is still skipped.
+                If Mid(strData.Trim, 1, f_strCommentWord(intCmtCount).Trim().Length) = f_strCommentWord(intCmtCount).Trim Then
+                    blnComment = True
+                End If
+            Next
+        End If
+        Return blnComment
     End Function
 
     Private Function mfnc_objSortedDataTable(ByVal strFileName As String) As DataTable
@@ -165,15 +168,15 @@ Public Class clsSortDiff
         With objDataTable
             .Columns.Add(objDataColumn00)
             strFileData = mfnc_strFileData(strFileName)
+            'ソート実施 in the binary order that ffnc_objDiffData compares in
+            Array.Sort(strFileData, StringComparer.Ordinal)
             For intCount = 0 To strFileData.Length - 1
                 objDataRow = .NewRow
                 objDataRow(0) = strFileData(intCount)
                 .Rows.Add(objDataRow)
             Next
         End With
-        'ソート実施
         objDataView = New DataView(objDataTable)
-        objDataView.Sort = "DataLine"
         '結果格納
         For Each objDataRowView In objDataView
             objDataRow = objSortedDataTable.NewRow
