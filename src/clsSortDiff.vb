@@ -4,8 +4,8 @@ Imports System.Text
 Public Class clsSortDiff
     Private m_strOrgFileName As String
     Private m_strCmpFileName As String
-    Private m_objOrgDataTable As DataTable
-    Private m_objCmpDataTable As DataTable
+    Private m_objOrgDataTable As New DataTable
+    Private m_objCmpDataTable As New DataTable
     Private m_objDiffDataTable As DataTable
 
 
@@ -42,7 +42,7 @@ Public Class clsSortDiff
                 blnRetValue = True
             Catch exp As Exception
             Finally
-                sWriter.Close()
+                If sWriter IsNot Nothing Then sWriter.Close()
             End Try
         Catch exp As Exception
         End Try
@@ -189,7 +189,7 @@ Public Class clsSortDiff
     Private Function mfnc_strFileData(ByVal strFileName As String) As String()
         Dim intCount As Integer
         Dim sReader As StreamReader
-        Dim strFileData() As String = Nothing
+        Dim strFileData() As String = New String() {}
         Dim strData As String = ""
         intCount = 0
         sReader = Nothing
@@ -208,7 +208,7 @@ Public Class clsSortDiff
             Loop
         Catch exp As Exception
         Finally
-            sReader.Close()
+            If sReader IsNot Nothing Then sReader.Close()
         End Try
         Return strFileData
     End Function

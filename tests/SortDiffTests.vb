@@ -45,6 +45,10 @@ Public Class SortDiffTests
     Public Sub ReadingDropsBlankLinesAndSortsTheRest()
         Dim objTable As DataTable = SortDiff({"b", "", "   ", " c", "a"}, {"a"}).OrgDataTable
         Assert.Equal({" c", "a", "b"}, objTable.Rows.Cast(Of DataRow)().Select(Function(r) r(0).ToString).ToArray())
+        Assert.Equal({"|a"}, Diff({"", " "}, {"a"}))
+        Dim objSortDiff As New clsSortDiff
+        objSortDiff.OrgFileName = Path.Combine(m_strFolder, "missing.txt")
+        Assert.Empty(objSortDiff.OrgDataTable.Rows)
     End Sub
 
     <Fact>
@@ -139,6 +143,8 @@ Public Class SortDiffTests
     Public Sub GridViewShowsTheDiff()
         Using objForm As New frmSortDiff
             objForm.Show()
+            objForm.mnuGridView.PerformClick()
+            Assert.Equal(0, objForm.DataGridView1.Rows.Count)
             Dim objSortDiff As clsSortDiff = GetType(frmSortDiff).GetField("m_objSortDiff", BindingFlags.Instance Or BindingFlags.NonPublic).GetValue(objForm)
             objSortDiff.OrgFileName = WriteFile("org.txt", "a", "c")
             objSortDiff.CmpFileName = WriteFile("cmp.txt", "b", "c")
