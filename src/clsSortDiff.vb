@@ -150,23 +150,13 @@ Public Class clsSortDiff
     Private Function mfnc_objSortedDataTable(ByVal strFileName As String) As DataTable
         Dim intCount As Integer
         Dim objSortedDataTable As New DataTable
-        Dim objDataTable As New DataTable
         Dim objDataColumn As DataColumn
-        Dim objDataColumn00 As DataColumn
-        Dim objDataView As DataView
         Dim strFileData() As String
-        Dim objDataRowView As DataRowView
         objDataColumn = New DataColumn("DataLine")
-        ' A DataColumn can belong to only one DataTable, so each table needs its own column
-        ' object.
-        objDataColumn00 = New DataColumn("DataLine")
         Dim objDataRow As DataRow = Nothing
+        'データ取得
         With objSortedDataTable
             .Columns.Add(objDataColumn)
-        End With
-        'データ取得
-        With objDataTable
-            .Columns.Add(objDataColumn00)
             strFileData = mfnc_strFileData(strFileName)
             'ソート実施 in the binary order that ffnc_objDiffData compares in
             Array.Sort(strFileData, StringComparer.Ordinal)
@@ -176,13 +166,6 @@ Public Class clsSortDiff
                 .Rows.Add(objDataRow)
             Next
         End With
-        objDataView = New DataView(objDataTable)
-        '結果格納
-        For Each objDataRowView In objDataView
-            objDataRow = objSortedDataTable.NewRow
-            objDataRow(0) = objDataRowView.Row.Item(0).ToString
-            objSortedDataTable.Rows.Add(objDataRow)
-        Next
         Return objSortedDataTable
     End Function
 
