@@ -42,7 +42,7 @@ Partial Class frmSortDiff
         Me.mnuSame = New System.Windows.Forms.ToolStripMenuItem
         Me.mnuExclusion = New System.Windows.Forms.ToolStripMenuItem
         Me.mnuOutput = New System.Windows.Forms.ToolStripMenuItem
-        Me.グリッド表示GToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
+        Me.出力OToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
         Me.mnuGridView = New System.Windows.Forms.ToolStripMenuItem
         Me.mnuCSVOutput = New System.Windows.Forms.ToolStripMenuItem
         Me.DataGridView1 = New System.Windows.Forms.DataGridView
@@ -97,7 +97,7 @@ Partial Class frmSortDiff
         '
         'MenuStrip1
         '
-        Me.MenuStrip1.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.ファイルFToolStripMenuItem, Me.設定SToolStripMenuItem, Me.グリッド表示GToolStripMenuItem})
+        Me.MenuStrip1.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.ファイルFToolStripMenuItem, Me.設定SToolStripMenuItem, Me.出力OToolStripMenuItem})
         Me.MenuStrip1.Location = New System.Drawing.Point(0, 0)
         Me.MenuStrip1.Name = "MenuStrip1"
         Me.MenuStrip1.Size = New System.Drawing.Size(772, 26)
@@ -166,12 +166,12 @@ Partial Class frmSortDiff
         Me.mnuOutput.Size = New System.Drawing.Size(143, 22)
         Me.mnuOutput.Text = "出力する(&O)"
         '
-        'グリッド表示GToolStripMenuItem
+        '出力OToolStripMenuItem
         '
-        Me.グリッド表示GToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.mnuGridView, Me.mnuCSVOutput})
-        Me.グリッド表示GToolStripMenuItem.Name = "グリッド表示GToolStripMenuItem"
-        Me.グリッド表示GToolStripMenuItem.Size = New System.Drawing.Size(63, 22)
-        Me.グリッド表示GToolStripMenuItem.Text = "出力(&O)"
+        Me.出力OToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.mnuGridView, Me.mnuCSVOutput})
+        Me.出力OToolStripMenuItem.Name = "出力OToolStripMenuItem"
+        Me.出力OToolStripMenuItem.Size = New System.Drawing.Size(63, 22)
+        Me.出力OToolStripMenuItem.Text = "出力(&O)"
         '
         'mnuGridView
         '
@@ -263,7 +263,7 @@ Partial Class frmSortDiff
     Friend WithEvents mnuCompareFile As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents ToolStripMenuItem1 As System.Windows.Forms.ToolStripSeparator
     Friend WithEvents mnuQuit As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents グリッド表示GToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents 出力OToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents mnuGridView As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents mnuCSVOutput As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents SaveFileDialog1 As System.Windows.Forms.SaveFileDialog

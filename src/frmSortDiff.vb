@@ -7,7 +7,7 @@ Public Class frmSortDiff
     Private m_strCsvFileName As String
     Private m_objSortDiff As New clsSortDiff
 
-    Private Sub Form1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub frmSortDiff_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Me.Text = mcst_strProgramName
         ' Start in exclusion mode so one item of the pair is checked from the first run.
         mnuExclusion.Checked = True
