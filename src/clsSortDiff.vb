@@ -6,7 +6,6 @@ Public Class clsSortDiff
     Private m_strCmpFileName As String
     Private m_objOrgDataTable As New DataTable
     Private m_objCmpDataTable As New DataTable
-    Private m_objDiffDataTable As DataTable
 
 
     '' <summary>比較データ書き込み関数</summary>
@@ -32,7 +31,6 @@ Public Class clsSortDiff
                                 ControlChars.Quote &
                                 ControlChars.CrLf
             Next
-            sWriter = Nothing
             '書込
             Try
                 ' Append is False, so an existing file is overwritten.
@@ -55,7 +53,6 @@ Public Class clsSortDiff
         Dim intOrgCount As Integer = 0
         Dim intCmpCount As Integer = 0
         Dim intCount As Integer
-        Dim intLen As Integer
         Dim objOrgDataColumn As DataColumn
         Dim objCmpDataColumn As DataColumn
         Dim objDataRow As DataRow = Nothing
@@ -158,7 +155,7 @@ Public Class clsSortDiff
         With objSortedDataTable
             .Columns.Add(objDataColumn)
             strFileData = mfnc_strFileData(strFileName)
-            'ソート実施 in the binary order that ffnc_objDiffData compares in
+            'ソート実施 (ordinal, the order ffnc_objDiffData compares in)
             Array.Sort(strFileData, StringComparer.Ordinal)
             For intCount = 0 To strFileData.Length - 1
                 objDataRow = .NewRow
